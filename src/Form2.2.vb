@@ -76,7 +76,6 @@ Module Module1
             ' Each character code goes up by one, which undoes the shift from encode.
             result = result & Chr(Asc([char]) + 1)
         Next
-        result = "[Messenger Fusion Encoded Text]" & vbNewLine & result
         Return result
     End Function
     Public Function eightball() As String

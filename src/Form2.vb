@@ -675,10 +675,12 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' BringToFront only changes the z-order. Panel8 keeps whatever position the tree selection
-    ''' last gave it.
+    ''' Moves the changelog page into the page box, where the tree selection had pushed it below the
+    ''' window, and puts it in front of the about page.
     ''' </summary>
     Private Sub Label35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label35.Click
+        Panel8.Top = 63
+        Panel8.Left = 142
         Panel8.BringToFront()
     End Sub
 

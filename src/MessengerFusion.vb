@@ -58,7 +58,7 @@ Public Class MessengerFusion
                 My.Settings.AwayMessageStatus = UserStatus.Away
             ElseIf strings(2) = "Busy" Then
                 My.Settings.AwayMessageStatus = UserStatus.Busy
-            ElseIf strings(2) = "Be Right Back" Then
+            ElseIf strings(2) = "BeRightBack" Then
                 My.Settings.AwayMessageStatus = UserStatus.BeRightBack
             ElseIf strings(2) = "Idle" Then
                 My.Settings.AwayMessageStatus = UserStatus.Idle
@@ -338,6 +338,12 @@ Public Class MessengerFusion
             ElseIf e.TextMessage.StartsWith("!lastsaid") Then
                 e.Cancel = True
                 LastSaid.Show()
+            ElseIf e.TextMessage.StartsWith("!awaymsg") Then
+                e.Cancel = True
+                ' Substring(9) drops "!awaymsg ". Setting the status afterwards puts the new away
+                ' text into effect at once.
+                My.Settings.AwayMessage = e.TextMessage.Substring(9)
+                Mess.AddInProperties.Status = My.Settings.AwayMessageStatus
             ElseIf e.TextMessage.StartsWith("!away") Then
                 e.Cancel = True
                 Mess.AddInProperties.Status = UserStatus.Away
@@ -417,12 +423,6 @@ Public Class MessengerFusion
                 Else
                     Mess.SendActionMessage(Mess.LocalUser.FriendlyName + " slaps " + e.UserTo.FriendlyName + " around a bit with " + e.TextMessage.Substring(6), e.UserTo)
                 End If
-            ElseIf e.TextMessage.StartsWith("!awaymsg") Then
-                e.Cancel = True
-                ' Substring(9) drops "!awaymsg ". Setting the status afterwards puts the new away
-                ' text into effect at once.
-                My.Settings.AwayMessage = e.TextMessage.Substring(9)
-                Mess.AddInProperties.Status = My.Settings.AwayMessageStatus
             ElseIf e.TextMessage.StartsWith("!about") Then
                 e.Cancel = True
                 Dim strAbout As String

@@ -1,0 +1,48 @@
+''' <summary>
+''' The options window (Form2) as the add-in opens it.
+''' </summary>
+Public Class OptionsTests
+    Inherits AddInTest
+
+    <Test()>
+    Public Sub AutoResponderRepliesToTrigger()
+        Start("ShowOnLoad", "True", "EnableAutoResponder", "True")
+        Dim options As Form2 = Window(Of Form2)()
+        Find(Of TextBox)(options, "TextBox2").Text = "hi"
+        Find(Of TextBox)(options, "TextBox1").Text = "hello there"
+        Find(Of Button)(options, "Button3").PerformClick()
+        client.Receive("hi Sam")
+        Assert.That(Shown, Does.EndWith("me@example.com -> friend@example.com: hello there" & Environment.NewLine))
+    End Sub
+
+    <Test()>
+    Public Sub MenuOpensWindowShowingSavedSettings()
+        Start("EnableAwayMessage", "True")
+        client.Send("!menu")
+        Dim options As Form2 = Window(Of Form2)()
+        Dim enableAway As CheckBox = Find(Of CheckBox)(options, "CheckBox6")
+        Assert.That(enableAway.Checked, [Is].True)
+        enableAway.Checked = False
+        client.SignOut()
+        Assert.That(Saved("EnableAwayMessage"), [Is].EqualTo("False"))
+    End Sub
+
+    <Test()>
+    Public Sub TreeNodeShowsItsPage()
+        Start("ShowOnLoad", "True")
+        Dim options As Form2 = Window(Of Form2)()
+        Dim tree As TreeView = Find(Of TreeView)(options, "TreeView1")
+        tree.SelectedNode = tree.Nodes.Find("contactalerts", True)(0)
+        Assert.That(Find(Of Panel)(options, "Panel10").Location, [Is].EqualTo(New Drawing.Point(142, 63)))
+        Assert.That(Find(Of Panel)(options, "Panel1").Top, [Is].GreaterThan(options.ClientSize.Height))
+    End Sub
+
+    <Test()>
+    Public Sub SelectedCommandShowsItsHelp()
+        Start("ShowOnLoad", "True")
+        Dim options As Form2 = Window(Of Form2)()
+        Find(Of ListBox)(options, "ListBox6").SelectedItem = "!reverse"
+        Assert.That(Find(Of TextBox)(options, "TextBox8").Text, [Is].EqualTo("Command"))
+        Assert.That(Find(Of TextBox)(options, "TextBox7").Text, [Is].EqualTo("Reverses text"))
+    End Sub
+End Class

@@ -1,0 +1,61 @@
+''' <summary>
+''' Starting from the client's saved state, saving it at sign-out, and the older Form1 window.
+''' </summary>
+Public Class SettingsTests
+    Inherits AddInTest
+
+    <Test()>
+    Public Sub StartFillsPropertiesAndReadsSavedState()
+        Start("EnableCommands", "False")
+        Assert.That(client.AddInProperties.FriendlyName, [Is].EqualTo("Messenger Fusion 1.42"))
+        Assert.That(client.AddInProperties.Creator, [Is].EqualTo("Sam Example"))
+        client.Send("!reverse hello")
+        Assert.That(Shown, [Is].EqualTo("me@example.com -> friend@example.com: !reverse hello" & Environment.NewLine))
+    End Sub
+
+    <Test()>
+    Public Sub FirstStartSavesDefaults()
+        StartFrom(Nothing)
+        Assert.That(client.SavedState.Split("¦"c), Has.Length.EqualTo(37))
+    End Sub
+
+    <Test()>
+    Public Sub SignOutSavesWordFilterForNextStart()
+        Start("ShowOnLoad", "True", "EnableWordFilter", "True")
+        Dim options As Form2 = Window(Of Form2)()
+        Find(Of TextBox)(options, "TextBox5").Text = "teh"
+        Find(Of TextBox)(options, "TextBox6").Text = "the"
+        Find(Of Button)(options, "Button2").PerformClick()
+        client.SignOut()
+        Assert.That(Saved("WordsInWordFilter"), [Is].EqualTo("teh\the/"))
+
+        Dim savedState As String = client.SavedState
+        CloseWindows()
+        StartFrom(savedState)
+        Assert.That(Find(Of ListBox)(Window(Of Form2)(), "ListBox2").Items, [Is].EqualTo({"teh"}))
+        client.Send("teh end")
+        Assert.That(Shown, [Is].EqualTo("me@example.com -> friend@example.com: the end" & Environment.NewLine))
+    End Sub
+
+    <Test()>
+    Public Sub BeRightBackAwayStatusSurvivesRestart()
+        Start()
+        Start("AwayMessageStatus", "BeRightBack", "EnableAwayMessage", "True")
+        client.AddInProperties.Status = UserStatus.BeRightBack
+        client.Receive("hi")
+        Assert.That(Shown, Does.EndWith("me@example.com -> friend@example.com: back soon" & Environment.NewLine))
+        client.SignOut()
+        Assert.That(Saved("AwayMessageStatus"), [Is].EqualTo("BeRightBack"))
+    End Sub
+
+    <Test()>
+    Public Sub Form1LoadsListsFromSettings()
+        Start("WordsInWordFilter", "teh\the/", "ResponceInAutoResponder", "hi\hello/")
+        Dim form As New Form1
+        form.Show()
+        Assert.That(Find(Of ListBox)(form, "ListBox2").Items, [Is].EqualTo({"teh"}))
+        Assert.That(Find(Of ListBox)(form, "ListBox3").Items, [Is].EqualTo({"the"}))
+        Assert.That(Find(Of ListBox)(form, "ListBox7").Items, [Is].EqualTo({"hi"}))
+        Assert.That(Find(Of ListBox)(form, "ListBox8").Items, [Is].EqualTo({"hello"}))
+    End Sub
+End Class
