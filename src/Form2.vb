@@ -121,9 +121,10 @@ Partial Public Class Form2
         loadResponces(My.Settings.ResponceInAutoResponder)
         textBox9.Text = My.Settings.AwayMessage
         TextBox11.Text = My.Settings.AlertText
-        ' AwayMessageStatus is an enum, so the item is matched by the enum member name. If no
-        ' combo item has that text, the combo stays with no selection.
-        comboBox4.SelectedItem = My.Settings.AwayMessageStatus.ToString
+        ' AwayMessageStatus is an enum, so the item is matched by the enum member name, with
+        ' BeRightBack spelled as the combo shows it. If no combo item has that text, the combo stays
+        ' with no selection.
+        comboBox4.SelectedItem = My.Settings.AwayMessageStatus.ToString.Replace("BeRightBack", "Be Right Back")
         CheckBox1.Checked = My.Settings.EnableCommands
         CheckBox2.Checked = My.Settings.EnableTags
         CheckBox3.Checked = My.Settings.EnableAwayMessageAlert

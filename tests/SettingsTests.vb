@@ -40,7 +40,8 @@ Public Class SettingsTests
     <Test()>
     Public Sub BeRightBackAwayStatusSurvivesRestart()
         Start()
-        Start("AwayMessageStatus", "BeRightBack", "EnableAwayMessage", "True")
+        Start("AwayMessageStatus", "BeRightBack", "EnableAwayMessage", "True", "ShowOnLoad", "True")
+        Assert.That(Find(Of ComboBox)(Window(Of Form2)(), "comboBox4").SelectedItem, [Is].EqualTo("Be Right Back"))
         client.AddInProperties.Status = UserStatus.BeRightBack
         client.Receive("hi")
         Assert.That(Shown, Does.EndWith("me@example.com -> friend@example.com: back soon" & Environment.NewLine))
