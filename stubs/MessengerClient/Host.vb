@@ -1,9 +1,6 @@
 ' Stand-in for the Messenger chat client program. It loads an add-in as the client does, then
 ' reads typed lines: a plain line is a message the local user sends to the one contact, and a
 ' line starting with "/" is something the client or the contact does (see Run).
-Imports System.Reflection
-Imports System.Threading
-Imports Microsoft.Messenger
 
 Module Host
     Private client As MessengerClient
