@@ -5,6 +5,8 @@
 Public MustInherit Class AddInTest
     ' The saved state's fields, in the order SaveSettings joins them.
     Private Shared ReadOnly Fields() As String = {"AwayMessage", "EnableAwayMessage", "AwayMessageStatus", "EnableCommands", "EnableTags", "ShowOnLoad", "EnableAwayMessageAlert", "WordsInWordFilter", "EnableWordFilter", "ResponceInAutoResponder", "EnableAutoResponder", "EnableByeMessage", "EnableLastSaid", "IgnoreUnknownCommands", "AlertOnContactOffline", "AlertType", "AlertText", "EnableStatusDP", "statusdpOnline", "statusdpAway", "statusdpBrb", "statusdpBusy", "statusdpLunch", "statusdpPhone", "EnableCurrentMood", "CmoodHappyDP", "CmoodHappyPSM", "CmoodHappyPSMtext", "CmoodSadDP", "CmoodSadPSM", "CmoodSadPSMtext", "CmoodAngryDP", "CmoodAngryPSM", "CmoodAngryPSMtext", "CmoodConfusedDP", "CmoodConfusedPSM", "CmoodConfusedPSMtext"}
+    ' How the client shows a message that the local user sent to the contact.
+    Protected Const Sent As String = "me@example.com -> friend@example.com: "
     Protected client As MessengerClient
     Private output As StringWriter
 

@@ -12,7 +12,7 @@ Public Class AlertTests
         Assert.That(Shown, Does.Not.Contain("back soon"))
         client.AddInProperties.Status = UserStatus.Away
         client.Receive("hi")
-        Assert.That(Shown, Does.EndWith("me@example.com -> friend@example.com: back soon" & Environment.NewLine))
+        Assert.That(Shown, Does.EndWith(Sent & "back soon" & Environment.NewLine))
     End Sub
 
     <Test()>

@@ -4,8 +4,6 @@
 Public Class CommandTests
     Inherits AddInTest
 
-    Private Const Sent As String = "me@example.com -> friend@example.com: "
-
     <TestCase("!reverse hello", "olleh")>
     <TestCase("!leet hello world", "HeLlO WoRlD")>
     <TestCase("!roll", "Dice Rolled: [1-6]")>

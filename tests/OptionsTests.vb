@@ -12,7 +12,7 @@ Public Class OptionsTests
         Find(Of TextBox)(options, "TextBox1").Text = "hello there"
         Find(Of Button)(options, "Button3").PerformClick()
         client.Receive("hi Sam")
-        Assert.That(Shown, Does.EndWith("me@example.com -> friend@example.com: hello there" & Environment.NewLine))
+        Assert.That(Shown, Does.EndWith(Sent & "hello there" & Environment.NewLine))
     End Sub
 
     <Test()>

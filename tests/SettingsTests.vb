@@ -10,7 +10,7 @@ Public Class SettingsTests
         Assert.That(client.AddInProperties.FriendlyName, [Is].EqualTo("Messenger Fusion 1.42"))
         Assert.That(client.AddInProperties.Creator, [Is].EqualTo("Sam Example"))
         client.Send("!reverse hello")
-        Assert.That(Shown, [Is].EqualTo("me@example.com -> friend@example.com: !reverse hello" & Environment.NewLine))
+        Assert.That(Shown, [Is].EqualTo(Sent & "!reverse hello" & Environment.NewLine))
     End Sub
 
     <Test()>
@@ -34,7 +34,7 @@ Public Class SettingsTests
         StartFrom(savedState)
         Assert.That(Find(Of ListBox)(Window(Of Form2)(), "ListBox2").Items, [Is].EqualTo({"teh"}))
         client.Send("teh end")
-        Assert.That(Shown, [Is].EqualTo("me@example.com -> friend@example.com: the end" & Environment.NewLine))
+        Assert.That(Shown, [Is].EqualTo(Sent & "the end" & Environment.NewLine))
     End Sub
 
     <Test()>
@@ -44,7 +44,7 @@ Public Class SettingsTests
         Assert.That(Find(Of ComboBox)(Window(Of Form2)(), "comboBox4").SelectedItem, [Is].EqualTo("Be Right Back"))
         client.AddInProperties.Status = UserStatus.BeRightBack
         client.Receive("hi")
-        Assert.That(Shown, Does.EndWith("me@example.com -> friend@example.com: back soon" & Environment.NewLine))
+        Assert.That(Shown, Does.EndWith(Sent & "back soon" & Environment.NewLine))
         client.SignOut()
         Assert.That(Saved("AwayMessageStatus"), [Is].EqualTo("BeRightBack"))
     End Sub
