@@ -1140,6 +1140,7 @@ Partial Class Form2
         Me.AcceptButton = Me.Button1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(478, 385)
+        Me.ControlBox = False
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.TreeView1)
         Me.Controls.Add(Me.Panel1)

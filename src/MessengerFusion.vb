@@ -4,8 +4,8 @@ Public Class MessengerFusion
     Implements IMessengerAddIn
     Public WithEvents Mess As MessengerClient
     ''' <summary>
-    ''' OpForm and options are separate instances. The responder and word filter read their lists
-    ''' only from OpForm.
+    ''' OpForm is the one options window that !menu, the client's options button and the away
+    ''' status prompt show; the responder and word filter read their lists from it. options is unused.
     ''' </summary>
     Private OpForm As New Form2
     Private options As New Form2
@@ -28,8 +28,10 @@ Public Class MessengerFusion
             .FriendlyName = "Messenger Fusion 1.42"
             .Url = New Uri("http://www.fusion-addin.example/mf/")
         End With
-        If My.Settings.ShowOnLoad = True Then
-            OpForm.Show()
+        ' OpForm is shown once so that its Load fills the word filter and auto responder lists.
+        OpForm.Show()
+        If My.Settings.ShowOnLoad = False Then
+            OpForm.Hide()
         End If
     End Sub
 
@@ -558,7 +560,7 @@ Public Class MessengerFusion
     End Sub
 
     Private Sub Mess_ShowOptionsDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mess.ShowOptionsDialog
-        options.Show()
+        OpForm.Show()
     End Sub
 
     ''' <summary>

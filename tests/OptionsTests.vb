@@ -16,6 +16,20 @@ Public Class OptionsTests
     End Sub
 
     <Test()>
+    Public Sub OptionsButtonWindowFillsWordFilterThatIsSaved()
+        Start("EnableWordFilter", "True", "WordsInWordFilter", "teh\the/")
+        client.ShowOptions()
+        Dim options As Form2 = Window(Of Form2)()
+        Find(Of TextBox)(options, "TextBox5").Text = "abc"
+        Find(Of TextBox)(options, "TextBox6").Text = "xyz"
+        Find(Of Button)(options, "Button2").PerformClick()
+        client.Send("teh abc")
+        Assert.That(Shown, [Is].EqualTo(Sent & "the xyz" & Environment.NewLine))
+        client.SignOut()
+        Assert.That(Saved("WordsInWordFilter"), [Is].EqualTo("teh\the/abc\xyz/"))
+    End Sub
+
+    <Test()>
     Public Sub MenuOpensWindowShowingSavedSettings()
         Start("EnableAwayMessage", "True")
         client.Send("!menu")

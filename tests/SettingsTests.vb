@@ -38,6 +38,20 @@ Public Class SettingsTests
     End Sub
 
     <Test()>
+    Public Sub SavedListsWorkAndSurviveWithShowOnLoadOff()
+        Start("EnableWordFilter", "True", "WordsInWordFilter", "teh\the/", "EnableAutoResponder", "True", "ResponceInAutoResponder", "ping\pong/")
+        client.Send("teh end")
+        client.Receive("ping")
+        Assert.That(Shown, Does.StartWith(Sent & "the end" & Environment.NewLine))
+        Assert.That(Shown, Does.EndWith(Sent & "pong" & Environment.NewLine))
+        client.Send("!menu")
+        Assert.That(Find(Of ListBox)(Window(Of Form2)(), "ListBox2").Items, [Is].EqualTo({"teh"}))
+        client.SignOut()
+        Assert.That(Saved("WordsInWordFilter"), [Is].EqualTo("teh\the/"))
+        Assert.That(Saved("ResponceInAutoResponder"), [Is].EqualTo("ping\pong/"))
+    End Sub
+
+    <Test()>
     Public Sub BeRightBackAwayStatusSurvivesRestart()
         Start()
         Start("AwayMessageStatus", "BeRightBack", "EnableAwayMessage", "True", "ShowOnLoad", "True")

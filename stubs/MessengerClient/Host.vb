@@ -59,6 +59,8 @@ Module Host
     End Function
 
     Private Sub Run(ByVal line As String)
+        ' A typed \n stands for a line break in a message, as the add-in writes it.
+        line = line.Replace("\n", vbNewLine)
         Try
             If line.StartsWith("/in ") Then
                 client.Receive(line.Substring(4))
