@@ -29,8 +29,8 @@ Public Class Form1
         End If
 
         ' Selection works by matching the enum value's name against the combo item texts, such as
-        ' "Away".
-        comboBox4.SelectedItem = My.Settings.AwayMessageStatus.ToString
+        ' "Away", with BeRightBack spelled as the combo shows it.
+        comboBox4.SelectedItem = My.Settings.AwayMessageStatus.ToString.Replace("BeRightBack", "Be Right Back")
         CheckBox5.Checked = My.Settings.EnableWordFilter
         CheckBox7.Checked = My.Settings.ShowOnLoad
         CheckBox14.Checked = My.Settings.EnableAutoResponder
@@ -70,8 +70,9 @@ Public Class Form1
         listBox1.SelectedIndex = 0
     End Sub
     ''' <summary>
-    ''' Stored format is "text\replacement/" repeated. For example, "lol\laugh/brb\be right back/"
-    ''' puts "lol" and "brb" in ListBox2, and "laugh" and "be right back" in ListBox3.
+    ''' Stored format is "text\replacement/" repeated, each side escaped as a URI data string. For
+    ''' example, "lol\laugh/brb\be%20right%20back/" puts "lol" and "brb" in ListBox2, and "laugh" and
+    ''' "be right back" in ListBox3.
     ''' </summary>
     Public Sub loadWords(ByVal words As String)
         If Not String.IsNullOrEmpty(words) Then
@@ -81,8 +82,8 @@ Public Class Form1
                 If word.Length Then
                     ' Every non-empty segment must contain a "\", because index 1 is read from the
                     ' split.
-                    ListBox2.Items.Add(word.Split(CChar("\"))(0))
-                    ListBox3.Items.Add(word.Split(CChar("\"))(1))
+                    ListBox2.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(0)))
+                    ListBox3.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(1)))
                 End If
             Next
         End If
@@ -90,13 +91,12 @@ Public Class Form1
 #End Region
     ''' <summary>
     ''' Rows are paired by index, so ListBox2 and ListBox3 must have the same count and order.
-    ''' Neither side may contain "/" or "\", because those are the separators and they are not
-    ''' escaped.
+    ''' Each side is escaped, so a "/" or "\" in it is not read as a separator.
     ''' </summary>
     Public Sub saveWords()
         Dim IsWords As String = ""
         For i As Integer = 0 To ListBox2.Items.Count - 1
-            IsWords &= ListBox2.Items(i) & "\" & ListBox3.Items(i) & "/"
+            IsWords &= Uri.EscapeDataString(ListBox2.Items(i)) & "\" & Uri.EscapeDataString(ListBox3.Items(i)) & "/"
         Next
         My.Settings.WordsInWordFilter = IsWords
     End Sub
@@ -142,7 +142,7 @@ Public Class Form1
         ElseIf str = "(!MYPSM)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Your Personal Status Message"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi, my psm is: (!PSM)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi, my psm is: " & Chr(32) & """My PSM"""
+            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi, my psm is: (!MYPSM)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi, my psm is: " & Chr(32) & """My PSM"""
         ElseIf str = "!menu" Then
             textBox1.Text = "Command"
             textBox2.Text = "Shows Messenger Fusion Options Menu"
@@ -273,8 +273,9 @@ Public Class Form1
     End Sub
 
     Private Sub ListBox2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.DoubleClick
-        ' A row must be selected in both lists, because RemoveAt is given each list's own
-        ' SelectedIndex. Removing from one list does not change the other's index.
+        ' RemoveAt is given each list's own SelectedIndex. Removing from one list does not change
+        ' the other's index. With no row selected it does nothing.
+        If ListBox2.SelectedIndex = -1 Then Exit Sub
         Select Case MsgBox("Do you wish to remove this word filter?", MsgBoxStyle.YesNo)
             Case MsgBoxResult.Yes
                 ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
@@ -283,6 +284,7 @@ Public Class Form1
     End Sub
 
     Private Sub ListBox3_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.DoubleClick
+        If ListBox3.SelectedIndex = -1 Then Exit Sub
         Select Case MsgBox("Do you wish to remove this word filter?", MsgBoxStyle.YesNo)
             Case MsgBoxResult.Yes
                 ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
@@ -320,6 +322,7 @@ Public Class Form1
     ''' row.
     ''' </summary>
     Private Sub ListBox7_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox7.DoubleClick
+        If ListBox7.SelectedIndex = -1 Then Exit Sub
         Select Case MsgBox("Do you wish to remove this auto responce?", MsgBoxStyle.YesNo)
             Case MsgBoxResult.Yes
                 ListBox7.Items.RemoveAt(ListBox7.SelectedIndex)
@@ -332,6 +335,7 @@ Public Class Form1
     End Sub
 
     Private Sub ListBox8_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox8.DoubleClick
+        If ListBox8.SelectedIndex = -1 Then Exit Sub
         Select Case MsgBox("Do you wish to remove this auto responce?", MsgBoxStyle.YesNo)
             Case MsgBoxResult.Yes
                 ListBox7.Items.RemoveAt(ListBox7.SelectedIndex)
@@ -346,21 +350,21 @@ Public Class Form1
         If Not String.IsNullOrEmpty(words) Then
             For Each word As String In words.Split(CChar("/"))
                 If word.Length Then
-                    ListBox7.Items.Add(word.Split(CChar("\"))(0))
-                    ListBox8.Items.Add(word.Split(CChar("\"))(1))
+                    ListBox7.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(0)))
+                    ListBox8.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(1)))
                 End If
             Next
         End If
     End Sub
 
     ''' <summary>
-    ''' Builds one "received\reply/" segment per row. Two rows give "hi\hello/bye\see you/", and an
+    ''' Builds one "received\reply/" segment per row. Two rows give "hi\hello/bye\see%20you/", and an
     ''' empty list stores an empty string.
     ''' </summary>
     Public Sub saveResponce()
         Dim IsWords As String = ""
         For i As Integer = 0 To ListBox7.Items.Count - 1
-            IsWords &= ListBox7.Items(i) & "\" & ListBox8.Items(i) & "/"
+            IsWords &= Uri.EscapeDataString(ListBox7.Items(i)) & "\" & Uri.EscapeDataString(ListBox8.Items(i)) & "/"
         Next
         My.Settings.ResponceInAutoResponder = IsWords
     End Sub

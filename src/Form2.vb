@@ -236,26 +236,27 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Removes the same index from both lists so that the remaining pairs stay aligned. This needs
-    ''' a selected row, because RemoveAt with SelectedIndex -1 throws.
+    ''' Removes the same index from both lists so that the remaining pairs stay aligned. With no
+    ''' row selected it does nothing.
     ''' </summary>
     Private Sub ListBox2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.DoubleClick
-        If MsgBox("Do you wish to remove this word filter?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If ListBox2.SelectedIndex <> -1 AndAlso MsgBox("Do you wish to remove this word filter?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
             ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
         End If
     End Sub
 
     Private Sub ListBox3_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.DoubleClick
-        If MsgBox("Do you wish to remove this word filter?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If ListBox3.SelectedIndex <> -1 AndAlso MsgBox("Do you wish to remove this word filter?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
             ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
         End If
     End Sub
 
     ''' <summary>
-    ''' Reads the stored word filter list, whose format is "key\value/" repeated. For example
-    ''' "teh\the/hi\hello/" adds "teh" and "hi" to ListBox2, and "the" and "hello" to ListBox3. A
+    ''' Reads the stored word filter list, whose format is "key\value/" repeated, each side escaped
+    ''' as a URI data string. For example "teh\the/w%2Fe\whatever/" adds "teh" and "w/e" to ListBox2,
+    ''' and "the" and "whatever" to ListBox3. A
     ''' Nothing or empty string adds nothing. Items are appended without clearing, so calling this
     ''' twice duplicates every pair.
     ''' </summary>
@@ -272,8 +273,8 @@ Partial Public Class Form2
                     ' Each non-empty record must contain a backslash, or the (1) index on the next
                     ' line throws IndexOutOfRangeException. Only the first two backslash-separated
                     ' parts are kept.
-                    ListBox2.Items.Add(word.Split("\"c)(0))
-                    ListBox3.Items.Add(word.Split("\"c)(1))
+                    ListBox2.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(0)))
+                    ListBox3.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(1)))
                 End If
             Next
         End If
@@ -282,8 +283,8 @@ Partial Public Class Form2
     ''' <summary>
     ''' Writes the inverse of loadWords. ListBox2 item i and ListBox3 item i become "key\value/".
     ''' With ("teh","the") and ("hi","hello") the result is "teh\the/hi\hello/". An empty list
-    ''' stores "", which loadWords reads as no entries. A key or value containing "/" or "\" does
-    ''' not read back as the same pair.
+    ''' stores "", which loadWords reads as no entries. Each side is escaped, so a "/" or "\" in it
+    ''' is not read as a separator.
     ''' </summary>
     Public Sub saveWords()
         Dim icount As Integer = 0
@@ -291,7 +292,7 @@ Partial Public Class Form2
         ' The loop runs by ListBox2's count and indexes ListBox3 with the same index, so both
         ' lists must always hold the same number of items.
         Do Until icount > ListBox2.Items.Count - 1
-            withheld = withheld & ListBox2.Items.Item(icount) & "\" & ListBox3.Items.Item(icount) & "/"
+            withheld = withheld & Uri.EscapeDataString(ListBox2.Items.Item(icount)) & "\" & Uri.EscapeDataString(ListBox3.Items.Item(icount)) & "/"
             icount += 1
         Loop
         My.Settings.WordsInWordFilter = withheld
@@ -312,7 +313,7 @@ Partial Public Class Form2
     ''' Removes the selected row from both auto responder lists so that the pairs stay aligned.
     ''' </summary>
     Private Sub ListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
-        If MsgBox("Do you wish to remove this auto responce?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If ListBox1.SelectedIndex <> -1 AndAlso MsgBox("Do you wish to remove this auto responce?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
             ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
         End If
@@ -323,7 +324,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ListBox4_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.DoubleClick
-        If MsgBox("Do you wish to remove this auto responce?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If ListBox4.SelectedIndex <> -1 AndAlso MsgBox("Do you wish to remove this auto responce?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
             ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
         End If
@@ -351,8 +352,8 @@ Partial Public Class Form2
             For Each word In wordsarray
                 If word.Length = 0 Then
                 Else
-                    ListBox1.Items.Add(word.Split("\"c)(0))
-                    ListBox4.Items.Add(word.Split("\"c)(1))
+                    ListBox1.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(0)))
+                    ListBox4.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(1)))
                 End If
             Next
         End If
@@ -366,7 +367,7 @@ Partial Public Class Form2
         Dim icount As Integer = 0
         Dim withheld As String = ""
         Do Until icount > ListBox1.Items.Count - 1
-            withheld = withheld & ListBox1.Items.Item(icount) & "\" & ListBox4.Items.Item(icount) & "/"
+            withheld = withheld & Uri.EscapeDataString(ListBox1.Items.Item(icount)) & "\" & Uri.EscapeDataString(ListBox4.Items.Item(icount)) & "/"
             icount += 1
         Loop
         My.Settings.ResponceInAutoResponder = withheld
@@ -463,7 +464,7 @@ Partial Public Class Form2
                 TextBox8.Text = "Tag"
                 TextBox7.Text = "Shows Your Personal Status Message"
                 TextBox4.Text = ("You Send:" & vbCrLf & _
-              "Hi, my psm is: (!PSM)" & vbCrLf & _
+              "Hi, my psm is: (!MYPSM)" & vbCrLf & _
               "They Recieve:" & vbCrLf & _
               "Hi, my psm is: " & " ""My PSM""")
             Case "!menu"
@@ -654,16 +655,16 @@ Partial Public Class Form2
                 TextBox8.Text = "Tag"
                 TextBox7.Text = "Shows Their Status"
                 TextBox4.Text = ("You Type:" & vbCrLf & _
-                    "!8ball Does this work?" & vbCrLf & _
+                    "Your status is: (!S)" & vbCrLf & _
            "They Recieve:" & vbCrLf & _
-           "8ball says: It looks possible")
+           "Your status is: Online")
             Case "(!SP)"
                 TextBox8.Text = "Tag"
                 TextBox7.Text = "Shows Your Status"
                 TextBox4.Text = ("You Type:" & vbCrLf & _
-                    "!8ball Does this work?" & vbCrLf & _
+                    "My status is: (!SP)" & vbCrLf & _
            "They Recieve:" & vbCrLf & _
-           "8ball says: It looks possible")
+           "My status is: Busy")
         End Select
     End Sub
 
@@ -673,6 +674,16 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' A user's close hides the window as OK does, so the instance is not disposed.
+    ''' </summary>
+    Private Sub Form2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     ''' <summary>

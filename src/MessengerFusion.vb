@@ -246,9 +246,9 @@ Public Class MessengerFusion
                 End If
             End If
         End If
-        ' The ElseIf chain sets at most one tile. A status with no entry here, or one whose flag
-        ' is off, leaves the current tile unchanged.
-        If My.Settings.EnableStatusDP Then
+        ' Only the local user's own change sets a tile. The ElseIf chain sets at most one tile. A
+        ' status with no entry here, or one whose flag is off, leaves the current tile unchanged.
+        If My.Settings.EnableStatusDP And e.User.Email = Mess.LocalUser.Email Then
             If e.User.Status = UserStatus.Online And My.Settings.statusdpOnline Then
                 Mess.AddInProperties.UserTile = My.Resources.OnlineDP
             ElseIf e.User.Status = UserStatus.BeRightBack And My.Settings.statusdpBrb Then
@@ -342,9 +342,9 @@ Public Class MessengerFusion
                 LastSaid.Show()
             ElseIf e.TextMessage.StartsWith("!awaymsg") Then
                 e.Cancel = True
-                ' Substring(9) drops "!awaymsg ". Setting the status afterwards puts the new away
-                ' text into effect at once.
-                My.Settings.AwayMessage = e.TextMessage.Substring(9)
+                ' Mid from 10 drops "!awaymsg " (and gives "" for "!awaymsg" alone). Setting the
+                ' status afterwards puts the new away text into effect at once.
+                My.Settings.AwayMessage = Mid(e.TextMessage, 10)
                 Mess.AddInProperties.Status = My.Settings.AwayMessageStatus
             ElseIf e.TextMessage.StartsWith("!away") Then
                 e.Cancel = True
@@ -366,8 +366,8 @@ Public Class MessengerFusion
                 Mess.AddInProperties.Status = UserStatus.Busy
             ElseIf e.TextMessage.StartsWith("!psm") Then
                 e.Cancel = True
-                ' Substring(5) drops "!psm ", so "!psm hello" sets "hello".
-                Mess.AddInProperties.PersonalStatusMessage = e.TextMessage.Substring(5)
+                ' Mid from 6 drops "!psm ", so "!psm hello" sets "hello" and "!psm" alone sets "".
+                Mess.AddInProperties.PersonalStatusMessage = Mid(e.TextMessage, 6)
             ElseIf e.TextMessage.StartsWith("!!") Then
                 e.Cancel = True
                 ' Drops one "!", so "!!hi" is sent as "!hi". This lets a message start with "!"
@@ -375,8 +375,8 @@ Public Class MessengerFusion
                 Mess.SendTextMessage((e.TextMessage.Substring(1)), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!action") Then
                 e.Cancel = True
-                ' Substring(8) drops "!action ".
-                Mess.SendActionMessage((e.TextMessage.Substring(8)), e.UserTo)
+                ' Mid from 9 drops "!action ".
+                Mess.SendActionMessage((Mid(e.TextMessage, 9)), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!repeat") Then
                 e.Cancel = True
                 ' The target is replaced on every toggle, including the one that turns repeating
@@ -390,8 +390,8 @@ Public Class MessengerFusion
 
             ElseIf e.TextMessage.StartsWith("!leet") Then
                 e.Cancel = True
-                ' Substring(6) drops "!leet ".
-                Mess.SendTextMessage(LeetMSG(e.TextMessage.Substring(6)), e.UserTo)
+                ' Mid from 7 drops "!leet ".
+                Mess.SendTextMessage(LeetMSG(Mid(e.TextMessage, 7)), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!roll") Then
                 e.Cancel = True
                 Mess.SendTextMessage("Dice Rolled: " & Rndnum(), e.UserTo)
@@ -400,8 +400,8 @@ Public Class MessengerFusion
                 Mess.SendTextMessage("8Ball Says: " + eightball(), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!reverse") Then
                 e.Cancel = True
-                ' Substring(9) drops "!reverse ".
-                Mess.SendTextMessage(ReverseString(e.TextMessage.Substring(9)), e.UserTo)
+                ' Mid from 10 drops "!reverse ".
+                Mess.SendTextMessage(ReverseString(Mid(e.TextMessage, 10)), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!encode") Then
                 e.Cancel = True
                 ' "!encode" is 7 characters, so "!encode " with only a trailing space passes this
@@ -432,11 +432,11 @@ Public Class MessengerFusion
                 Mess.SendTextMessage(strAbout, e.UserTo)
             ElseIf e.TextMessage.StartsWith("!google") Then
                 e.Cancel = True
-                ' Spaces become + only in the link, so "!google red car" gives q=red+car while the
-                ' first line keeps the spaces.
-                Dim text As String = e.TextMessage.Substring(8).Replace(" ", "+")
+                ' The query is escaped only in the link, with spaces as +, so "!google red car" gives
+                ' q=red+car while the first line keeps the spaces.
+                Dim text As String = Uri.EscapeDataString(Mid(e.TextMessage, 9)).Replace("%20", "+")
                 Dim query As String
-                query = "Google Search For: " + e.TextMessage.Substring(8) + vbNewLine + "http://www.google.com/search?q=" + text
+                query = "Google Search For: " + Mid(e.TextMessage, 9) + vbNewLine + "http://www.google.com/search?q=" + text
                 Mess.SendTextMessage(query, e.UserTo)
             ElseIf e.TextMessage.StartsWith("!") Then
                 ' With IgnoreUnknownCommands set, unknown "!" text is sent unchanged.
@@ -505,17 +505,17 @@ Public Class MessengerFusion
         If My.Settings.EnableWordFilter = True Then
             ' ListBox2 and ListBox3 are parallel: item i of ListBox3 replaces item i of ListBox2.
             ' Matching is case-sensitive, and replacements run in list order on t, so a later
-            ' entry can rewrite an earlier replacement.
+            ' entry can rewrite an earlier replacement. An empty entry replaces nothing.
             For integer1 = 0 To OpForm.ListBox2.Items.Count - 1 Step +1
-                If e.TextMessage.Contains(OpForm.ListBox2.Items(integer1)) Then
+                If OpForm.ListBox2.Items(integer1) <> "" AndAlso e.TextMessage.Contains(OpForm.ListBox2.Items(integer1)) Then
                     t = t.Replace(OpForm.ListBox2.Items(integer1), OpForm.ListBox3.Items(integer1))
                     boolean1 = True
                 End If
             Next integer1
         End If
         ' Any tag or filter match cancels the typed message and sends the rewritten text in its
-        ' place.
-        If boolean1 = True Then
+        ' place, unless a command has already taken the message.
+        If boolean1 = True And e.Cancel = False Then
             e.Cancel = True
             Mess.SendTextMessage(t, e.UserTo)
         End If

@@ -56,6 +56,13 @@ Public MustInherit Class AddInTest
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>
+    ''' What a click or double-click by the user raises on a control: "OnClick" or "OnDoubleClick".
+    ''' </summary>
+    Protected Sub Raise(ByVal control As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     <TearDown()>
     Public Sub CloseWindows()
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()

@@ -24,6 +24,9 @@ Public Class AlertTests
         Dim log As ListBox = Find(Of ListBox)(Window(Of Dialog2)(), "ListBox1")
         Assert.That(log.Items(0), Does.EndWith(") me@example.com -> friend@example.com: hello"))
         Assert.That(log.Items(1), Does.EndWith(") friend@example.com -> me@example.com: hi back"))
+        Window(Of Dialog2)().Close()
+        client.Send("!lastsaid")
+        Assert.That(Window(Of Dialog2)().Visible, [Is].True)
     End Sub
 
     <TestCase("msntoast", GetType(SplashScreen2))>
@@ -41,6 +44,8 @@ Public Class AlertTests
     <Test()>
     Public Sub StatusSetsItsDisplayPicture()
         Start("EnableStatusDP", "True", "statusdpAway", "True")
+        client.ChangeStatus(client.Contact, UserStatus.Away)
+        Assert.That(client.AddInProperties.UserTile, [Is].Null)
         client.AddInProperties.Status = UserStatus.Away
         Dim tile As Drawing.Image = client.AddInProperties.UserTile
         Assert.That(tile.Size, [Is].EqualTo(New Drawing.Size(96, 96)))

@@ -5,12 +5,15 @@ Public Class CommandTests
     Inherits AddInTest
 
     <TestCase("!reverse hello", "olleh")>
+    <TestCase("!reverse", "")>
+    <TestCase("!leet", "")>
     <TestCase("!leet hello world", "HeLlO WoRlD")>
     <TestCase("!roll", "Dice Rolled: [1-6]")>
     <TestCase("!8ball will it work?", "8Ball Says: (Its Not likely|It looks possible|Yes|No|Things are looking up|Ask again later|Only If you Get me a brownie|Certinally)")>
     <TestCase("!!menu", "!menu")>
     <TestCase("!about", "Messenger Fusion Addin\r\nCreated By: Sam Example \r\nFor more information click here:\r\nhttp://www.fusion-addin.example/mf")>
     <TestCase("!google red car", "Google Search For: red car\r\nhttp://www.google.com/search\?q=red\+car")>
+    <TestCase("!google", "Google Search For: \r\nhttp://www.google.com/search\?q=")>
     Public Sub CommandSendsItsText(ByVal typed As String, ByVal pattern As String)
         Start()
         client.Send(typed)
@@ -20,6 +23,7 @@ Public Class CommandTests
     <TestCase("!slap", "Sam slaps Alex around a bit with a large trout")>
     <TestCase("!slap a wet fish", "Sam slaps Alex around a bit with a wet fish")>
     <TestCase("!action waves", "waves")>
+    <TestCase("!action", "")>
     Public Sub CommandSendsAnAction(ByVal typed As String, ByVal action As String)
         Start()
         client.Send(typed)
@@ -45,6 +49,11 @@ Public Class CommandTests
         Start()
         client.Send("!psm gone fishing")
         Assert.That(client.LocalUser.PersonalStatusMessage, [Is].EqualTo("gone fishing"))
+        client.Send("!psm")
+        Assert.That(client.LocalUser.PersonalStatusMessage, [Is].Empty)
+        ' A command with a tag in it is not sent on to the contact.
+        client.Send("!psm talking to (!N)")
+        Assert.That(Shown, Does.Not.Contain(Sent))
     End Sub
 
     <Test()>
@@ -60,6 +69,7 @@ Public Class CommandTests
     <Test()>
     Public Sub AwaymsgSetsAwayMessageAndStatus()
         Start("EnableAwayMessage", "True")
+        client.Send("!awaymsg")
         client.Send("!awaymsg back at five")
         Assert.That(client.LocalUser.Status, [Is].EqualTo(UserStatus.Away))
         client.Receive("hi")

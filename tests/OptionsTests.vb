@@ -30,6 +30,26 @@ Public Class OptionsTests
     End Sub
 
     <Test()>
+    Public Sub EmptyWordFilterPairChangesNothing()
+        Start("ShowOnLoad", "True", "EnableWordFilter", "True")
+        Find(Of Button)(Window(Of Form2)(), "Button2").PerformClick()
+        client.Send("hello")
+        Assert.That(Shown, [Is].EqualTo(Sent & "hello" & Environment.NewLine))
+    End Sub
+
+    <Test()>
+    Public Sub DoubleClickWithNoRowSelectedRemovesNothing()
+        Start("ShowOnLoad", "True", "WordsInWordFilter", "teh\the/")
+        Dim words As ListBox = Find(Of ListBox)(Window(Of Form2)(), "ListBox2")
+        Raise(words, "OnDoubleClick")
+        Assert.That(words.Items, [Is].EqualTo({"teh"}))
+        Dim form As New Form1
+        form.Show()
+        Raise(Find(Of ListBox)(form, "ListBox2"), "OnDoubleClick")
+        Assert.That(Find(Of ListBox)(form, "ListBox2").Items, [Is].EqualTo({"teh"}))
+    End Sub
+
+    <Test()>
     Public Sub MenuOpensWindowShowingSavedSettings()
         Start("EnableAwayMessage", "True")
         client.Send("!menu")
@@ -37,6 +57,9 @@ Public Class OptionsTests
         Dim enableAway As CheckBox = Find(Of CheckBox)(options, "CheckBox6")
         Assert.That(enableAway.Checked, [Is].True)
         enableAway.Checked = False
+        options.Close()
+        client.Send("!menu")
+        Assert.That(options.Visible, [Is].True)
         client.SignOut()
         Assert.That(Saved("EnableAwayMessage"), [Is].EqualTo("False"))
     End Sub

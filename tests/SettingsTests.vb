@@ -38,6 +38,31 @@ Public Class SettingsTests
     End Sub
 
     <Test()>
+    Public Sub PairsWithSlashesSurviveRestart()
+        Start("ShowOnLoad", "True", "EnableWordFilter", "True", "EnableAutoResponder", "True")
+        Dim options As Form2 = Window(Of Form2)()
+        Find(Of TextBox)(options, "TextBox5").Text = "w/e"
+        Find(Of TextBox)(options, "TextBox6").Text = "what\ever"
+        Find(Of Button)(options, "Button2").PerformClick()
+        Find(Of TextBox)(options, "TextBox2").Text = "a/b"
+        Find(Of TextBox)(options, "TextBox1").Text = "c\d"
+        Find(Of Button)(options, "Button3").PerformClick()
+        client.SignOut()
+
+        Dim savedState As String = client.SavedState
+        CloseWindows()
+        StartFrom(savedState)
+        client.Send("w/e")
+        client.Receive("a/b")
+        Assert.That(Shown, Does.StartWith(Sent & "what\ever" & Environment.NewLine))
+        Assert.That(Shown, Does.EndWith(Sent & "c\d" & Environment.NewLine))
+        Dim form As New Form1
+        form.Show()
+        Assert.That(Find(Of ListBox)(form, "ListBox2").Items, [Is].EqualTo({"w/e"}))
+        Assert.That(Find(Of ListBox)(form, "ListBox8").Items, [Is].EqualTo({"c\d"}))
+    End Sub
+
+    <Test()>
     Public Sub SavedListsWorkAndSurviveWithShowOnLoadOff()
         Start("EnableWordFilter", "True", "WordsInWordFilter", "teh\the/", "EnableAutoResponder", "True", "ResponceInAutoResponder", "ping\pong/")
         client.Send("teh end")
@@ -72,5 +97,15 @@ Public Class SettingsTests
         Assert.That(Find(Of ListBox)(form, "ListBox3").Items, [Is].EqualTo({"the"}))
         Assert.That(Find(Of ListBox)(form, "ListBox7").Items, [Is].EqualTo({"hi"}))
         Assert.That(Find(Of ListBox)(form, "ListBox8").Items, [Is].EqualTo({"hello"}))
+    End Sub
+
+    <Test()>
+    Public Sub Form1ChangelogOpensAgainAfterClosing()
+        Dim form As New Form1
+        form.Show()
+        Raise(Find(Of Label)(form, "Label15"), "OnClick")
+        Window(Of Dialog1)().Close()
+        Raise(Find(Of Label)(form, "Label15"), "OnClick")
+        Assert.That(Window(Of Dialog1)().Visible, [Is].True)
     End Sub
 End Class
