@@ -285,7 +285,7 @@ Public Class MessengerFusion
         If e.TextMessage.StartsWith("[Messenger Fusion Encoded Text]" + vbNewLine) Then
             MsgBox(decode(e.TextMessage))
         End If
-        Dim integer1 As Integer
+        Dim i As Integer
         If My.Settings.EnableLastSaid Then
             LastSaid.ListBox1.Items.Add("(" + DateTime.Now.ToLongTimeString + ") " + e.UserFrom.Email + " -> " + Mess.LocalUser.Email + ": " + e.TextMessage)
         End If
@@ -301,11 +301,11 @@ Public Class MessengerFusion
         If My.Settings.EnableAutoResponder = True Then
             ' ListBox1 holds triggers and ListBox4 holds replies at the same index. Every trigger
             ' contained in the message sends its reply, so one message can get several replies.
-            For integer1 = 0 To OpForm.ListBox1.Items.Count - 1 Step +1
-                If e.TextMessage.Contains(OpForm.ListBox1.Items(integer1)) Then
-                    Mess.SendTextMessage(OpForm.ListBox4.Items(integer1), e.UserFrom)
+            For i = 0 To OpForm.ListBox1.Items.Count - 1
+                If e.TextMessage.Contains(OpForm.ListBox1.Items(i)) Then
+                    Mess.SendTextMessage(OpForm.ListBox4.Items(i), e.UserFrom)
                 End If
-            Next integer1
+            Next i
         End If
 
         If My.Settings.EnableRepeat Then
@@ -319,13 +319,13 @@ Public Class MessengerFusion
     Private Sub Mess_OutgoingTextMessage(ByVal sender As Object, ByVal e As Microsoft.Messenger.OutgoingTextMessageEventArgs) Handles Mess.OutgoingTextMessage
         'Tags added after sorting to conserve any tags that were in a command
         Dim t As String = e.TextMessage
-        Dim boolean1 As Boolean = False
+        Dim rewritten As Boolean = False
 
         If My.Settings.EnableLastSaid Then
             LastSaid.ListBox1.Items.Add("(" + DateTime.Now.ToLongTimeString + ") " + Mess.LocalUser.Email + " -> " + e.UserTo.Email + ": " + e.TextMessage)
         End If
 
-        Dim integer1 As Integer
+        Dim i As Integer
 
         ' Commands are prefix matches tested in order, so the first matching prefix wins. A new
         ' command whose name starts with an earlier one's must go above it.
@@ -451,53 +451,53 @@ Public Class MessengerFusion
         If Not My.Settings.EnableTags = False Then
             If e.TextMessage.Contains("(!N)") Then
                 t = t.Replace("(!N)", e.UserTo.FriendlyName.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!M)") Then
                 t = t.Replace("(!M)", e.UserTo.Email.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!PSM)") Then
                 t = t.Replace("(!PSM)", e.UserTo.PersonalStatusMessage.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!NP)") Then
                 t = t.Replace("(!NP)", Mess.LocalUser.FriendlyName.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!MP)") Then
                 t = t.Replace("(!MP)", Mess.LocalUser.Email.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!MYPSM)") Then
                 t = t.Replace("(!MYPSM)", Mess.LocalUser.PersonalStatusMessage.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!T)") Then
                 t = t.Replace("(!T)", DateTime.Now.ToLongTimeString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!D)") Then
                 t = t.Replace("(!D)", DateTime.Now.ToLongDateString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!ROLL)") Then
                 ' The Rndnum result is computed once, so every "(!ROLL)" in one message gets the
                 ' same value.
                 t = t.Replace("(!ROLL)", Rndnum())
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!S)") Then
                 t = t.Replace("(!S)", e.UserTo.Status.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!SP)") Then
                 t = t.Replace("(!SP)", Mess.LocalUser.Status.ToString)
-                boolean1 = True
+                rewritten = True
             End If
             If e.TextMessage.Contains("(!test)") Then
                 t = t.Replace("(!test)", "test worked")
-                boolean1 = True
+                rewritten = True
             End If
         End If
 
@@ -506,16 +506,16 @@ Public Class MessengerFusion
             ' ListBox2 and ListBox3 are parallel: item i of ListBox3 replaces item i of ListBox2.
             ' Matching is case-sensitive, and replacements run in list order on t, so a later
             ' entry can rewrite an earlier replacement. An empty entry replaces nothing.
-            For integer1 = 0 To OpForm.ListBox2.Items.Count - 1 Step +1
-                If OpForm.ListBox2.Items(integer1) <> "" AndAlso e.TextMessage.Contains(OpForm.ListBox2.Items(integer1)) Then
-                    t = t.Replace(OpForm.ListBox2.Items(integer1), OpForm.ListBox3.Items(integer1))
-                    boolean1 = True
+            For i = 0 To OpForm.ListBox2.Items.Count - 1
+                If OpForm.ListBox2.Items(i) <> "" AndAlso e.TextMessage.Contains(OpForm.ListBox2.Items(i)) Then
+                    t = t.Replace(OpForm.ListBox2.Items(i), OpForm.ListBox3.Items(i))
+                    rewritten = True
                 End If
-            Next integer1
+            Next i
         End If
         ' Any tag or filter match cancels the typed message and sends the rewritten text in its
         ' place, unless a command has already taken the message.
-        If boolean1 = True And e.Cancel = False Then
+        If rewritten = True And e.Cancel = False Then
             e.Cancel = True
             Mess.SendTextMessage(t, e.UserTo)
         End If
