@@ -372,11 +372,11 @@ Public Class MessengerFusion
                 e.Cancel = True
                 ' Drops one "!", so "!!hi" is sent as "!hi". This lets a message start with "!"
                 ' without being read as a command.
-                Mess.SendTextMessage((e.TextMessage.Substring(1)), e.UserTo)
+                Mess.SendTextMessage(e.TextMessage.Substring(1), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!action") Then
                 e.Cancel = True
                 ' Mid from 9 drops "!action ".
-                Mess.SendActionMessage((Mid(e.TextMessage, 9)), e.UserTo)
+                Mess.SendActionMessage(Mid(e.TextMessage, 9), e.UserTo)
             ElseIf e.TextMessage.StartsWith("!repeat") Then
                 e.Cancel = True
                 ' The target is replaced on every toggle, including the one that turns repeating
@@ -427,17 +427,13 @@ Public Class MessengerFusion
                 End If
             ElseIf e.TextMessage.StartsWith("!about") Then
                 e.Cancel = True
-                Dim strAbout As String
-                strAbout = "Messenger Fusion Addin" + vbNewLine + "Created By: Sam Example " + vbNewLine + "For more information click here:" + vbNewLine + "http://www.fusion-addin.example/mf"
-                Mess.SendTextMessage(strAbout, e.UserTo)
+                Mess.SendTextMessage("Messenger Fusion Addin" + vbNewLine + "Created By: Sam Example " + vbNewLine + "For more information click here:" + vbNewLine + "http://www.fusion-addin.example/mf", e.UserTo)
             ElseIf e.TextMessage.StartsWith("!google") Then
                 e.Cancel = True
                 ' The query is escaped only in the link, with spaces as +, so "!google red car" gives
                 ' q=red+car while the first line keeps the spaces.
                 Dim text As String = Uri.EscapeDataString(Mid(e.TextMessage, 9)).Replace("%20", "+")
-                Dim query As String
-                query = "Google Search For: " + Mid(e.TextMessage, 9) + vbNewLine + "http://www.google.com/search?q=" + text
-                Mess.SendTextMessage(query, e.UserTo)
+                Mess.SendTextMessage("Google Search For: " + Mid(e.TextMessage, 9) + vbNewLine + "http://www.google.com/search?q=" + text, e.UserTo)
             ElseIf e.TextMessage.StartsWith("!") Then
                 ' With IgnoreUnknownCommands set, unknown "!" text is sent unchanged.
                 If My.Settings.IgnoreUnknownCommands = False Then
@@ -447,8 +443,7 @@ Public Class MessengerFusion
             End If
         End If
 
-        ' This is the same as EnableTags = True.
-        If Not My.Settings.EnableTags = False Then
+        If My.Settings.EnableTags Then
             If e.TextMessage.Contains("(!N)") Then
                 t = t.Replace("(!N)", e.UserTo.FriendlyName.ToString)
                 rewritten = True
@@ -526,7 +521,7 @@ Public Class MessengerFusion
         If My.Settings.EnableCurrentMood Then
             If e.TextMessage.Contains(":)") Then
                 If My.Settings.CmoodHappyDP = True Then
-                    Mess.AddInProperties.UserTile = (My.Resources.HappyDP)
+                    Mess.AddInProperties.UserTile = My.Resources.HappyDP
                 End If
                 If My.Settings.CmoodHappyPSM = True Then
                     Mess.AddInProperties.PersonalStatusMessage = My.Settings.CmoodHappyPSMtext

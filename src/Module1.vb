@@ -4,7 +4,6 @@ Module Module1
         Dim i As Integer
 
         tmpstr = ""
-        Dim strTemp As String
 
         ' Positions are 1-based. Odd positions become upper case and even positions lower case, so
         ' "hello" gives "HeLlO". An empty string skips the loop and returns "".
@@ -24,14 +23,13 @@ Module Module1
             ' i changes.
             strString = tmpstr
         Next i
-        strTemp = tmpstr
-        LeetMSG = strTemp
+        LeetMSG = tmpstr
     End Function
     Function Rndnum()
         ' This reseeds from the system timer on every call.
         Randomize()
         ' Rnd is in [0, 1), so the result is a die roll from 1 to 6.
-        Return Int((Rnd() * 6.0!) + 1.0!)
+        Return Int((Rnd() * 6) + 1)
     End Function
     Public Function ReverseString(ByVal TheString As String) As String
         Dim N As Integer
@@ -50,8 +48,7 @@ Module Module1
     End Function
     Public Function encode(ByVal text As String) As String
         Dim result As String = ""
-        Dim i As Integer = Len(text)
-        For index As Integer = 1 To i
+        For index As Integer = 1 To Len(text)
             Dim [char] As String = Mid(text, index, 1)
             ' Each character code goes down by one ("b" becomes "a"). Asc and Chr map codes above
             ' 127 through the system ANSI code page.
@@ -70,8 +67,7 @@ Module Module1
             text = text.Substring(33)
         End If
 
-        Dim i As Integer = Len(text)
-        For index As Integer = 1 To i
+        For index As Integer = 1 To Len(text)
             Dim [char] As String = Mid(text, index, 1)
             ' Each character code goes up by one, which undoes the shift from encode.
             result = result & Chr(Asc([char]) + 1)
