@@ -94,11 +94,11 @@ Public Class Form1
     ''' Each side is escaped, so a "/" or "\" in it is not read as a separator.
     ''' </summary>
     Public Sub saveWords()
-        Dim IsWords As String = ""
+        Dim saved As String = ""
         For i As Integer = 0 To ListBox2.Items.Count - 1
-            IsWords &= Uri.EscapeDataString(ListBox2.Items(i)) & "\" & Uri.EscapeDataString(ListBox3.Items(i)) & "/"
+            saved &= Uri.EscapeDataString(ListBox2.Items(i)) & "\" & Uri.EscapeDataString(ListBox3.Items(i)) & "/"
         Next
-        My.Settings.WordsInWordFilter = IsWords
+        My.Settings.WordsInWordFilter = saved
     End Sub
 
 #Region "Text Changes Event"
@@ -362,11 +362,11 @@ Public Class Form1
     ''' empty list stores an empty string.
     ''' </summary>
     Public Sub saveResponce()
-        Dim IsWords As String = ""
+        Dim saved As String = ""
         For i As Integer = 0 To ListBox7.Items.Count - 1
-            IsWords &= Uri.EscapeDataString(ListBox7.Items(i)) & "\" & Uri.EscapeDataString(ListBox8.Items(i)) & "/"
+            saved &= Uri.EscapeDataString(ListBox7.Items(i)) & "\" & Uri.EscapeDataString(ListBox8.Items(i)) & "/"
         Next
-        My.Settings.ResponceInAutoResponder = IsWords
+        My.Settings.ResponceInAutoResponder = saved
     End Sub
 
     Private Sub CheckBox15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox15.CheckedChanged

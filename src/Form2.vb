@@ -288,14 +288,14 @@ Partial Public Class Form2
     ''' </summary>
     Public Sub saveWords()
         Dim icount As Integer = 0
-        Dim withheld As String = ""
+        Dim saved As String = ""
         ' The loop runs by ListBox2's count and indexes ListBox3 with the same index, so both
         ' lists must always hold the same number of items.
         Do Until icount > ListBox2.Items.Count - 1
-            withheld = withheld & Uri.EscapeDataString(ListBox2.Items.Item(icount)) & "\" & Uri.EscapeDataString(ListBox3.Items.Item(icount)) & "/"
+            saved = saved & Uri.EscapeDataString(ListBox2.Items.Item(icount)) & "\" & Uri.EscapeDataString(ListBox3.Items.Item(icount)) & "/"
             icount += 1
         Loop
-        My.Settings.WordsInWordFilter = withheld
+        My.Settings.WordsInWordFilter = saved
     End Sub
 
     Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
@@ -365,12 +365,12 @@ Partial Public Class Form2
     ''' </summary>
     Public Sub saveResponce()
         Dim icount As Integer = 0
-        Dim withheld As String = ""
+        Dim saved As String = ""
         Do Until icount > ListBox1.Items.Count - 1
-            withheld = withheld & Uri.EscapeDataString(ListBox1.Items.Item(icount)) & "\" & Uri.EscapeDataString(ListBox4.Items.Item(icount)) & "/"
+            saved = saved & Uri.EscapeDataString(ListBox1.Items.Item(icount)) & "\" & Uri.EscapeDataString(ListBox4.Items.Item(icount)) & "/"
             icount += 1
         Loop
-        My.Settings.ResponceInAutoResponder = withheld
+        My.Settings.ResponceInAutoResponder = saved
     End Sub
 
     ''' <summary>
