@@ -78,12 +78,12 @@ Public Class Form1
         If Not String.IsNullOrEmpty(words) Then
             ' The trailing "/" leaves an empty last segment, which is skipped because a length of
             ' zero counts as False.
-            For Each word As String In words.Split(CChar("/"))
+            For Each word As String In words.Split("/"c)
                 If word.Length Then
                     ' Every non-empty segment must contain a "\", because index 1 is read from the
                     ' split.
-                    ListBox2.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(0)))
-                    ListBox3.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(1)))
+                    ListBox2.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(0)))
+                    ListBox3.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(1)))
                 End If
             Next
         End If
@@ -112,93 +112,93 @@ Public Class Form1
         If str = "(!N)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Contact's Friendlyname"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi (!N)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi ""Contacts Nick"""
+            textBox3.Text = "You Send:" & vbCrLf & "Hi (!N)" & vbCrLf & "They Recieve:" & vbCrLf & "Hi ""Contacts Nick"""
         ElseIf str = "(!T)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows the time"
             ' The example time and date are taken when the entry is selected, not when the form
             ' loads.
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "The time is: (!T)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "The time is: " & DateTime.Now.ToLongTimeString
+            textBox3.Text = "You Send:" & vbCrLf & "The time is: (!T)" & vbCrLf & "They Recieve:" & vbCrLf & "The time is: " & DateTime.Now.ToLongTimeString
         ElseIf str = "(!D)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows the date"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "The date is: (!D)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "The date is: " & DateTime.Now.ToLongDateString
+            textBox3.Text = "You Send:" & vbCrLf & "The date is: (!D)" & vbCrLf & "They Recieve:" & vbCrLf & "The date is: " & DateTime.Now.ToLongDateString
         ElseIf str = "(!M)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Contact's Email"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi (!M)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi contact@hotmail.com"
+            textBox3.Text = "You Send:" & vbCrLf & "Hi (!M)" & vbCrLf & "They Recieve:" & vbCrLf & "Hi contact@hotmail.com"
         ElseIf str = "(!PSM)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Contact's Personal Status Message"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi (!PSM)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi ""Contact's PSM"""
+            textBox3.Text = "You Send:" & vbCrLf & "Hi (!PSM)" & vbCrLf & "They Recieve:" & vbCrLf & "Hi ""Contact's PSM"""
         ElseIf str = "(!NP)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Your Friendlyname"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi, I'm (!NP)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi ""My Nick"""
+            textBox3.Text = "You Send:" & vbCrLf & "Hi, I'm (!NP)" & vbCrLf & "They Recieve:" & vbCrLf & "Hi ""My Nick"""
         ElseIf str = "(!MP)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Your Email"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi, I'm (!MP)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi ""My Email"""
+            textBox3.Text = "You Send:" & vbCrLf & "Hi, I'm (!MP)" & vbCrLf & "They Recieve:" & vbCrLf & "Hi ""My Email"""
         ElseIf str = "(!MYPSM)" Then
             textBox1.Text = "Tag"
             textBox2.Text = "Shows Your Personal Status Message"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "Hi, my psm is: (!MYPSM)" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "Hi, my psm is: " & Chr(32) & """My PSM"""
+            textBox3.Text = "You Send:" & vbCrLf & "Hi, my psm is: (!MYPSM)" & vbCrLf & "They Recieve:" & vbCrLf & "Hi, my psm is: " & Chr(32) & """My PSM"""
         ElseIf str = "!menu" Then
             textBox1.Text = "Command"
             textBox2.Text = "Shows Messenger Fusion Options Menu"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!menu" & Chr(13) & Chr(10) & "and the Messenger Fusion options window appears"
+            textBox3.Text = "You Send:" & vbCrLf & "!menu" & vbCrLf & "and the Messenger Fusion options window appears"
         ElseIf str = "!action" Then
             textBox1.Text = "Command"
             textBox2.Text = "Sends your contact a action message"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!action I am downloading Messenger Fusion" & Chr(13) & Chr(10) & "They Receive" & Chr(13) & Chr(10) & "----------" & Chr(13) & Chr(10) & "I am downloading Messenger Fusion" & Chr(13) & Chr(10) & "----------"
+            textBox3.Text = "You Send:" & vbCrLf & "!action I am downloading Messenger Fusion" & vbCrLf & "They Receive" & vbCrLf & "----------" & vbCrLf & "I am downloading Messenger Fusion" & vbCrLf & "----------"
         ElseIf str = "!google" Then
             textBox1.Text = "Command"
             textBox2.Text = "Sends your contact a google link"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!google Messenger Fusion" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "http://www.google.com/search?q=Messenger+Fusion!"
+            textBox3.Text = "You Send:" & vbCrLf & "!google Messenger Fusion" & vbCrLf & "They Recieve:" & vbCrLf & "http://www.google.com/search?q=Messenger+Fusion!"
         ElseIf str = "!nudge" Then
             textBox1.Text = "Command"
             textBox2.Text = "Sends your contact a nudge"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!nudge" & Chr(13) & Chr(10) & "They Recieve a Nudge"
+            textBox3.Text = "You Send:" & vbCrLf & "!nudge" & vbCrLf & "They Recieve a Nudge"
         ElseIf str = "!!" Then
             textBox1.Text = "Command"
             textBox2.Text = "Dont Parse Messenger Fusion Command"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!!menu" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "!menu"
+            textBox3.Text = "You Send:" & vbCrLf & "!!menu" & vbCrLf & "They Recieve:" & vbCrLf & "!menu"
         ElseIf str = "!online" Then
             textBox1.Text = "Command"
             textBox2.Text = "Change Status To Online"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!online" & Chr(13) & Chr(10) & "And your status changes to Online"
+            textBox3.Text = "You Send:" & vbCrLf & "!online" & vbCrLf & "And your status changes to Online"
         ElseIf str = "!away" Then
             textBox1.Text = "Command"
             textBox2.Text = "Change Status To Away"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!away" & Chr(13) & Chr(10) & "And your status changes to Away"
+            textBox3.Text = "You Send:" & vbCrLf & "!away" & vbCrLf & "And your status changes to Away"
         ElseIf str = "!busy" Then
             textBox1.Text = "Command"
             textBox2.Text = "Change Status To Busy"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!busy" & Chr(13) & Chr(10) & "And your status changes to Busy"
+            textBox3.Text = "You Send:" & vbCrLf & "!busy" & vbCrLf & "And your status changes to Busy"
         ElseIf str = "!brb" Then
             textBox1.Text = "Command"
             textBox2.Text = "Change Status To Be Right Back"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!brb" & Chr(13) & Chr(10) & "And your status changes to Be Right Back"
+            textBox3.Text = "You Send:" & vbCrLf & "!brb" & vbCrLf & "And your status changes to Be Right Back"
         ElseIf str = "!lunch" Then
             textBox1.Text = "Command"
             textBox2.Text = "Change Status To Out To Lunch"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!lunch" & Chr(13) & Chr(10) & "And your status changes to Out To Lunch"
+            textBox3.Text = "You Send:" & vbCrLf & "!lunch" & vbCrLf & "And your status changes to Out To Lunch"
         ElseIf str = "!phone" Then
             textBox1.Text = "Command"
             textBox2.Text = "Change Status To On The Phone"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!phone" & Chr(13) & Chr(10) & "And your status changes to On The Phone"
+            textBox3.Text = "You Send:" & vbCrLf & "!phone" & vbCrLf & "And your status changes to On The Phone"
         ElseIf str = "!psm" Then
             textBox1.Text = "Command"
             textBox2.Text = "Changes Your Personal Status Message"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!psm This is my new psm" & Chr(13) & Chr(10) & "And your Personal Status Message Changes To:" & Chr(13) & Chr(10) & "This is my new psm"
+            textBox3.Text = "You Send:" & vbCrLf & "!psm This is my new psm" & vbCrLf & "And your Personal Status Message Changes To:" & vbCrLf & "This is my new psm"
         ElseIf str = "!google" Then
             textBox1.Text = "Command"
             textBox2.Text = "Produces a google search link"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!google Messenger Fusion" & Chr(13) & Chr(10) & "They Recieve:" & Chr(13) & Chr(10) & "http://www.google.com/search?q=Messenger+Fusion"
+            textBox3.Text = "You Send:" & vbCrLf & "!google Messenger Fusion" & vbCrLf & "They Recieve:" & vbCrLf & "http://www.google.com/search?q=Messenger+Fusion"
         ElseIf str = "!awaymsg" Then
             textBox1.Text = "Command"
             textBox2.Text = "Changes your status to your predefined away message status, as well as setting a new away message"
-            textBox3.Text = "You Send:" & Chr(13) & Chr(10) & "!awaymsg Sorry, Away, will brb" & Chr(13) & Chr(10) & "And your away message changes to:" & Chr(13) & Chr(10) & "Sorry, Away, will brb" & Chr(13) & Chr(10) & "Your Status also changes to your predefined away message status"
+            textBox3.Text = "You Send:" & vbCrLf & "!awaymsg Sorry, Away, will brb" & vbCrLf & "And your away message changes to:" & vbCrLf & "Sorry, Away, will brb" & vbCrLf & "Your Status also changes to your predefined away message status"
         End If
     End Sub
 #End Region
@@ -348,10 +348,10 @@ Public Class Form1
     ''' </summary>
     Public Sub loadResponce(ByVal words As String)
         If Not String.IsNullOrEmpty(words) Then
-            For Each word As String In words.Split(CChar("/"))
+            For Each word As String In words.Split("/"c)
                 If word.Length Then
-                    ListBox7.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(0)))
-                    ListBox8.Items.Add(Uri.UnescapeDataString(word.Split(CChar("\"))(1)))
+                    ListBox7.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(0)))
+                    ListBox8.Items.Add(Uri.UnescapeDataString(word.Split("\"c)(1)))
                 End If
             Next
         End If
