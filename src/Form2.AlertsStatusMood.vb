@@ -1,5 +1,4 @@
 Partial Class Form2
-    Inherits Form
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         ' CheckedChanged also fires when a button is unchecked, so the setting is written only by
         ' the newly checked button.

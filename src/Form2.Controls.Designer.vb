@@ -1,5 +1,4 @@
 Partial Class Form2
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents Label29 As System.Windows.Forms.Label

@@ -1,5 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Each tree node shows one page. All eleven panels are first pushed to Top 435 or lower, which
